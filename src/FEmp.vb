@@ -319,7 +319,7 @@ Partial Public Class FEmp
             Exit Sub
         End If
         If activemode = 2 Then
-            Dim que As String = "format='" & Replace(Me.ListBox1.Text, "'", "''") & "'"
+            Dim que As String = "title='" & Replace(cboId.Text, "'", "''") & "'" & " AND format='" & Replace(Me.ListBox1.Text, "'", "''") & "'"
             delete("tb2", que)
             btnSave.Enabled = False
             btnCancel.Enabled = False
