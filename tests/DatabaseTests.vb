@@ -18,6 +18,7 @@ Public Class DatabaseTests
         Dim form As New FEmp()
         form.Show()
         UseDb(form, db)
+        form.loadCBO()
         Return form
     End Function
 
@@ -103,15 +104,10 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub FileTypeManagerAddsEditsAndDeletesTheTitlesFormats()
-        Dim db As String = FreshDb()
+        Dim db As String = Seeded("tb", "Books", "here", "tb", "Papers", "here", "tb2", "Papers", "pdf")
         Using main As Form1 = MainWindow(db), edit As FEmp = Editor(db)
-            edit.newr("Books", "here", "tb", "title", "query")
-            edit.newr("Papers", "here", "tb", "title", "query")
-            edit.newr("Papers", "pdf", "tb2", "title", "format")
-            main.loadCBO()
             ' The main window leaves its reader's connection open; the editor's writes still go through.
             main.Com1.SelectedItem = "Books"
-            edit.loadCBO()
             edit.cboId.SelectedItem = "Books"
             edit.btnmanage.PerformClick()
             Assert.Empty(edit.ListBox1.Items)
@@ -142,10 +138,8 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub SiteManagerAddsEditsAndDeletesSitesShownForInSites()
-        Dim db As String = FreshDb()
+        Dim db As String = Seeded("tb", "In Sites", "here site:sites")
         Using main As Form1 = MainWindow(db), edit As FEmp = Editor(db)
-            edit.newr("In Sites", "here site:sites", "tb", "title", "query")
-            main.loadCBO()
             edit.Button8.PerformClick()
             Assert.Empty(edit.ListBox1.Items)
 

@@ -7,8 +7,8 @@ Module UiHelpers
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, New Object() {EventArgs.Empty})
     End Sub
 
-    ' Copies the program's empty db.gbt from the test output to a new folder and points the
-    ' form's strPath at it, as its Load does with the program's own folder.
+    ' Copies the program's empty db.gbt from the test output to a new folder and returns the
+    ' strPath value for it, as a form's Load makes from the program's own folder.
     Function FreshDb() As String
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
@@ -33,7 +33,7 @@ Module UiHelpers
     End Sub
 
     ' Runs answer on the first form of type T that opens while the caller's modal loop runs.
-    Function WhenOpen(Of T As Form)(ByVal answer As Action(Of T), Optional ByVal which As Func(Of Form, Boolean) = Nothing) As Timer
+    Sub WhenOpen(Of T As Form)(ByVal answer As Action(Of T), Optional ByVal which As Func(Of Form, Boolean) = Nothing)
         Dim tick As New Timer With {.Interval = 100}
         AddHandler tick.Tick, Sub()
                                   For Each f As Form In Application.OpenForms
@@ -45,7 +45,6 @@ Module UiHelpers
                                   Next
                               End Sub
         tick.Start()
-        Return tick
-    End Function
+    End Sub
 
 End Module
