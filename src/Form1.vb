@@ -267,6 +267,7 @@ Public Class Form1
         ' ShowDialog blocks until the editor closes, so loadCBO then picks up any titles it
         ' changed.
         chd.ShowDialog()
+        chd.Dispose()
         loadCBO()
 
 

@@ -80,6 +80,26 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub QueryEditorButtonOpensTheEditorAndTheMainWindowListsItsNewTitle()
+        Dim db As String = FreshDb()
+        Using main As Form1 = MainWindow(db)
+            Dim opened As FEmp = Nothing
+            WhenOpen(Of FEmp)(Sub(edit)
+                                  opened = edit
+                                  UseDb(edit, db)
+                                  edit.btnNew.PerformClick()
+                                  edit.txtFN.Text = "Books"
+                                  edit.txtLN.Text = "here"
+                                  ClickYes(edit.btnSave)
+                                  edit.Close()
+                              End Sub)
+            main.Button3.PerformClick()
+            Assert.Equal({"Books"}, Texts(main.Com1.Items))
+            Assert.True(opened.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub QueryEditorInsertsRenamesAndDeletesRecords()
         Using edit As FEmp = Editor(FreshDb())
             edit.btnNew.PerformClick()
