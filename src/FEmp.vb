@@ -25,6 +25,7 @@ Partial Public Class FEmp
 
     '///////////Funciones sql ////////////////
     Public Function newr(ByVal insert As String, ByVal insert2 As String, ByVal tabelname As String, ByVal filedname1 As String, ByVal filedname2 As String) As String
+        Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
         Try
             Dim comando As New System.Data.OleDb.OleDbCommand
             ' Doubling single quotes keeps the value inside the SQL literal, so O'Neil is stored
@@ -32,17 +33,18 @@ Partial Public Class FEmp
             ' so callers pass only fixed names.
             Dim titlenew As String = Replace(insert, "'", "''")
             Dim bodynew As String = Replace(insert2, "'", "''")
-            Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
             comando.CommandText = "Insert Into " & tabelname & "(" & filedname1 & "," & filedname2 & ")Values ('" & titlenew & "', '" & bodynew & "')"
             comando.Connection = cn
             comando.Connection.Open()
             comando.ExecuteNonQuery()
             cn.Close()
-            ' Success and failure are reported only on the status bar. Callers ignore the return
-            ' value.
+            ' Success and failure are shown on the status bar. A failure's message is also
+            ' returned, so Save keeps the inputs.
             StatusBar1.Text = "Save."
         Catch ex As Exception
+            cn.Close()
             StatusBar1.Text = ex.Message
+            Return ex.Message
         End Try
     End Function
 
@@ -90,11 +92,11 @@ Partial Public Class FEmp
     End Function
     Public Function edit(ByVal insert As String, ByVal insert2 As String, ByVal tabelname As String, _
                 ByVal filedname1 As String, ByVal filedname2 As String, ByVal cond As String) As String
+        Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
         Try
             Dim comando As New System.Data.OleDb.OleDbCommand
             Dim titlenew As String = Replace(insert, "'", "''")
             Dim bodynew As String = Replace(insert2, "'", "''")
-            Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
             ' cond is appended as is, so callers must double its quotes themselves. Only the two
             ' values are escaped here. Every row matching cond is changed, not just one.
             comando.CommandText = "Update " & tabelname & " Set " & filedname1 & "= '" & titlenew & "', " & filedname2 & "= '" & bodynew & "'  WHERE " & cond
@@ -104,14 +106,16 @@ Partial Public Class FEmp
             cn.Close()
             StatusBar1.Text = "Edited."
         Catch ex As Exception
+            cn.Close()
             StatusBar1.Text = ex.Message
+            Return ex.Message
         End Try
     End Function
 
     Public Function delete(ByVal tabelname As String, ByVal cond As String) As String
+        Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
         Try
             Dim comando As New System.Data.OleDb.OleDbCommand
-            Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
             comando.CommandText = "Delete From " & tabelname & " WHERE " & cond
             comando.Connection = cn
             comando.Connection.Open()
@@ -119,6 +123,7 @@ Partial Public Class FEmp
             cn.Close()
             StatusBar1.Text = "Delete."
         Catch ex As Exception
+            cn.Close()
             StatusBar1.Text = ex.Message
         End Try
     End Function
@@ -175,12 +180,12 @@ Partial Public Class FEmp
         End If
         If activemode = 1 Then 'define en que curzor vamos a trabajar
             If intAccion = 1 Then 'inserR
-                newr(txtFN.Text, txtLN.Text, "tb", "title", "query")
+                If newr(txtFN.Text, txtLN.Text, "tb", "title", "query") <> "" Then Exit Sub
             ElseIf intAccion = 2 Then 'editar
                 ' cboId stays disabled during editing, so its text is still the old title. That
                 ' lets txtFN rename the record. Every tb row with that title is updated.
                 Dim que As String = "title='" & Replace(cboId.Text, "'", "''") & "'"
-                edit(txtFN.Text, txtLN.Text, "tb", "title", "query", que)
+                If edit(txtFN.Text, txtLN.Text, "tb", "title", "query", que) <> "" Then Exit Sub
             End If
             btnSave.Enabled = False
             btnCancel.Enabled = False
@@ -194,13 +199,13 @@ Partial Public Class FEmp
 
         If activemode = 2 Then 'define en que curzor vamos a trabajar
             If intAccion = 1 Then
-                newr(Me.cboId.Text, textbox1.Text, "tb2", "title", "format")
+                If newr(Me.cboId.Text, textbox1.Text, "tb2", "title", "format") <> "" Then Exit Sub
             ElseIf intAccion = 2 Then
                 ' The row is found by the selected title plus the old format still shown as the
                 ' list selection. The new format comes from textbox1, and the title is written
                 ' back unchanged from cboId.
                 Dim que As String = "title='" & Replace(cboId.Text, "'", "''") & "'" & " AND format= '" & Replace(ListBox1.Text, "'", "''") & "'"
-                edit(cboId.Text, textbox1.Text, "tb2", "title", "format", que)
+                If edit(cboId.Text, textbox1.Text, "tb2", "title", "format", que) <> "" Then Exit Sub
             End If
             btnSave.Enabled = False
             btnCancel.Enabled = False
@@ -215,12 +220,12 @@ Partial Public Class FEmp
             If intAccion = 1 Then 'new
                 ' find3 lists only rows where flag=yes, so this flag is what makes a saved site
                 ' show up.
-                newr(textbox1.Text, "yes", "site", "site", "flag")
+                If newr(textbox1.Text, "yes", "site", "site", "flag") <> "" Then Exit Sub
             ElseIf intAccion = 2 Then 'ediar
                 ' The row is keyed by the old site still selected in ListBox1. textbox1 holds the
                 ' replacement text.
                 Dim que As String = "site='" & Replace(ListBox1.Text, "'", "''") & "'"
-                edit(textbox1.Text, "yes", "site", "site", "flag", que)
+                If edit(textbox1.Text, "yes", "site", "site", "flag", que) <> "" Then Exit Sub
             End If
             btnSave.Enabled = False
             btnCancel.Enabled = False

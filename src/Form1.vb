@@ -59,7 +59,7 @@ Public Class Form1
         ' Only the "In Sites" template reads the site list and fills the "sites" placeholder. The
         ' comparison is case-sensitive.
         If Com1.Text <> "In Sites" Then
-            URL = "http://www.google.com/search?q=" + qq
+            URL = "http://www.google.com/search?q=" + Uri.EscapeDataString(qq)
 
 
             AxWebBrowser2.Navigate(URL)
@@ -69,7 +69,7 @@ Public Class Form1
             x = sitefind()
 
             qq = qq.Replace("sites", x)
-            URL = "http://www.google.com/search?q=" + qq
+            URL = "http://www.google.com/search?q=" + Uri.EscapeDataString(qq)
             AxWebBrowser2.Navigate(URL)
 
         End If
@@ -140,6 +140,7 @@ Public Class Form1
                 Me.ck1.Items.Add(reader("format"))
 
             End While
+            strConnection.Close()
 
 
         Catch ex As Exception

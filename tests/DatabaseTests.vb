@@ -65,13 +65,13 @@ Public Class DatabaseTests
             main.ck1.SetItemChecked(0, True)
             main.ck1.SetItemChecked(1, True)
             main.Button4.PerformClick()
-            Assert.Equal("http://www.google.com/search?q=Cats filetype:(pdf|doc)", main.AxWebBrowser2.Text)
+            Assert.Equal("http://www.google.com/search?q=Cats%20filetype%3A%28pdf%7Cdoc%29", main.AxWebBrowser2.Text)
 
             main.Com1.SelectedItem = "In Sites"
             main.ck2.SetItemChecked(0, True)
             main.ck2.SetItemChecked(1, True)
             main.Button4.PerformClick()
-            Assert.Equal("http://www.google.com/search?q=Cats site:( a.com | b.com  )", main.AxWebBrowser2.Text)
+            Assert.Equal("http://www.google.com/search?q=Cats%20site%3A%28%20a.com%20%7C%20b.com%20%20%29", main.AxWebBrowser2.Text)
 
             main.Com1.Text = "No such title"
             main.Button4.PerformClick()
@@ -126,7 +126,6 @@ Public Class DatabaseTests
     Public Sub FileTypeManagerAddsEditsAndDeletesTheTitlesFormats()
         Dim db As String = Seeded("tb", "Books", "here", "tb", "Papers", "here", "tb2", "Papers", "pdf")
         Using main As Form1 = MainWindow(db), edit As FEmp = Editor(db)
-            ' The main window leaves its reader's connection open; the editor's writes still go through.
             main.Com1.SelectedItem = "Books"
             edit.cboId.SelectedItem = "Books"
             edit.btnmanage.PerformClick()
