@@ -59,8 +59,8 @@ Partial Public Class FEmp
             ' If several rows share the title, the fields end up with the last one read. If none
             ' match, the old text stays, but Edit and Delete are still enabled.
             While Lector.Read
-                txtFN.Text = Lector.Item("title".ToString)
-                txtLN.Text = Lector.Item("query".ToString)
+                txtFN.Text = Lector.Item("title")
+                txtLN.Text = Lector.Item("query")
             End While
             cn.Close()
             btnmanage.Enabled = True
@@ -475,7 +475,7 @@ Partial Public Class FEmp
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         ' Copying the selection into textbox1 lets it be edited there while ListBox1.Text keeps
         ' the old value, which Save and Delete use as the row key.
-        Me.textbox1.Text = (Me.ListBox1.Text)
+        Me.textbox1.Text = Me.ListBox1.Text
     End Sub
 
 #End Region

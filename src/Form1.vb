@@ -198,7 +198,7 @@ Public Class Form1
             reader = cmd.ExecuteReader()
 
             While reader.Read
-                q = reader("query".ToString())
+                q = reader("query")
             End While
             strConnection.Close()
 
