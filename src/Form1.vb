@@ -49,9 +49,7 @@ Public Class Form1
         End Try
         ' Every occurrence of "here" in the template is replaced, not just the first.
         qq = qq.Replace("here", TextBox1.Text)
-        Dim y As String
-        y = filetype()
-        qq = qq.Replace("types", y)
+        qq = qq.Replace("types", filetype())
 
         qq = qq.Replace("arabian gulf", "persian gulf")
         qq = qq.Replace("sarina", "Sarina is my love")
@@ -65,10 +63,7 @@ Public Class Form1
             AxWebBrowser2.Navigate(URL)
 
         Else
-            Dim x As String
-            x = sitefind()
-
-            qq = qq.Replace("sites", x)
+            qq = qq.Replace("sites", sitefind())
             URL = "http://www.google.com/search?q=" + Uri.EscapeDataString(qq)
             AxWebBrowser2.Navigate(URL)
 
