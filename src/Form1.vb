@@ -77,11 +77,11 @@ Public Class Form1
     Function loadCBO() As String
         Try
             Dim cmd As New OleDbCommand ' Create new OleDbCommand Object.
-            Dim strConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
+            Dim connection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
 
             cmd.CommandText = "SELECT title FROM tb"
-            cmd.Connection = strConnection
-            strConnection.Open()
+            cmd.Connection = connection
+            connection.Open()
 
             Dim reader As OleDbDataReader
             reader = cmd.ExecuteReader()
@@ -92,7 +92,7 @@ Public Class Form1
             End While
 
 
-            strConnection.Close()
+            connection.Close()
 
 
 
@@ -120,13 +120,13 @@ Public Class Form1
     Function find2() As String
         Try
             Dim cmd As New OleDbCommand ' Create new OleDbCommand Object.
-            Dim strConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
+            Dim connection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
 
             ' OLE DB binds "?" by position, so the parameter name is not used.
             cmd.CommandText = "SELECT * FROM tb2 WHERE title=?"
             cmd.Parameters.AddWithValue("@title", Com1.Text)
-            cmd.Connection = strConnection
-            strConnection.Open()
+            cmd.Connection = connection
+            connection.Open()
 
             Dim reader As OleDbDataReader
             reader = cmd.ExecuteReader()
@@ -135,7 +135,7 @@ Public Class Form1
                 Me.ck1.Items.Add(reader("format"))
 
             End While
-            strConnection.Close()
+            connection.Close()
 
 
         Catch ex As Exception
@@ -183,19 +183,19 @@ Public Class Form1
 
         Try
             Dim cmd As New OleDbCommand ' Create new OleDbCommand Object.
-            Dim strConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
+            Dim connection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
 
             cmd.CommandText = "SELECT * FROM tb WHERE title=?"
             cmd.Parameters.AddWithValue("@title", Com1.Text)
-            cmd.Connection = strConnection
-            strConnection.Open()
+            cmd.Connection = connection
+            connection.Open()
             Dim reader As OleDbDataReader
             reader = cmd.ExecuteReader()
 
             While reader.Read
                 q = reader("query")
             End While
-            strConnection.Close()
+            connection.Close()
 
         Catch ex As Exception
             Me.StatusBar1.Text = ex.Message
@@ -205,19 +205,19 @@ Public Class Form1
     Function find3() As String
         Try
             Dim cmd As New OleDbCommand ' Create new OleDbCommand Object.
-            Dim strConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
+            Dim connection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;DATA SOURCE=" & strPath)
 
             ' Only sites flagged yes are listed.
             cmd.CommandText = "SELECT * FROM site WHERE flag=yes"
-            cmd.Connection = strConnection
-            strConnection.Open()
+            cmd.Connection = connection
+            connection.Open()
             Dim reader As OleDbDataReader
             reader = cmd.ExecuteReader()
             Me.ck2.Items.Clear()
             While reader.Read
                 Me.ck2.Items.Add(reader("site"))
             End While
-            strConnection.Close()
+            connection.Close()
         Catch ex As Exception
             Me.StatusBar1.Text = ex.Message
         End Try
